@@ -88,7 +88,6 @@ Partial Class frmLogin
         '
         'OK
         '
-        Me.OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OK.Location = New System.Drawing.Point(175, 195)
         Me.OK.Name = "OK"

@@ -21,6 +21,7 @@ Public Class frmLogin
             ' The fields go in untrimmed, and the password is never kept in settings.
             strConnectionString = "Data Source=" & DatabaseTextBox.Text & ";User Id=" & UsernameTextBox.Text & ";Password=" & PasswordTextBox.Text
         End If
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub frmLogin_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
