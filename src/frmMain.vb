@@ -15,6 +15,9 @@ Public Class frmMain
             End If
             strConnectionString = login.strConnectionString
         End Using
+
+        HighlightingManager.Manager.AddSyntaxModeFileProvider(New ResourceSyntaxModeProvider)
+        txtSQL.SetHighlighting("Oracle SQL Syntax")
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
