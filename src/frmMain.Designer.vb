@@ -11,6 +11,8 @@ Partial Class frmMain
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents txtSQL As ICSharpCode.TextEditor.TextEditorControl
+    Friend WithEvents btnRun As System.Windows.Forms.Button
+    Friend WithEvents grdResults As System.Windows.Forms.DataGridView
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -21,6 +23,9 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtSQL = New ICSharpCode.TextEditor.TextEditorControl
+        Me.btnRun = New System.Windows.Forms.Button
+        Me.grdResults = New System.Windows.Forms.DataGridView
+        CType(Me.grdResults, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'txtSQL
@@ -30,15 +35,32 @@ Partial Class frmMain
         Me.txtSQL.Size = New System.Drawing.Size(624, 150)
         Me.txtSQL.TabIndex = 0
         '
+        'btnRun
+        '
+        Me.btnRun.Dock = System.Windows.Forms.DockStyle.Top
+        Me.btnRun.Name = "btnRun"
+        Me.btnRun.Size = New System.Drawing.Size(624, 23)
+        Me.btnRun.TabIndex = 1
+        Me.btnRun.Text = "&Run"
+        '
+        'grdResults
+        '
+        Me.grdResults.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.grdResults.Name = "grdResults"
+        Me.grdResults.TabIndex = 2
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.grdResults)
+        Me.Controls.Add(Me.btnRun)
         Me.Controls.Add(Me.txtSQL)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "OQuery"
+        CType(Me.grdResults, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

@@ -18,6 +18,21 @@ Public Class frmMain
 
         HighlightingManager.Manager.AddSyntaxModeFileProvider(New ResourceSyntaxModeProvider)
         txtSQL.SetHighlighting("Oracle SQL Syntax")
+        btnRun.Enabled = strConnectionString <> "DEMO"
+    End Sub
+
+    Private Sub btnRun_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRun.Click
+        Try
+            Using connection As New OracleConnection(strConnectionString)
+                connection.Open()
+                Dim table As New DataTable
+                Dim adapter As New OracleDataAdapter(txtSQL.Text, connection)
+                adapter.Fill(table)
+                grdResults.DataSource = table
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+        End Try
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

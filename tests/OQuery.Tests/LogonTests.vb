@@ -32,7 +32,7 @@ Public Class LogonTests
     End Sub
 
     <Fact>
-    Sub DemoLogonDisablesCredentialsAndIsRemembered()
+    Sub DemoLogonDisablesCredentialsAndRunAndIsRemembered()
         Dim credentialsEnabled = True
         Dim main = Start(
             Sub(f)
@@ -43,6 +43,7 @@ Public Class LogonTests
             End Sub)
         Assert.False(credentialsEnabled)
         Assert.Equal("DEMO", main.strConnectionString)
+        Assert.False(main.btnRun.Enabled)
         main.Close()
         Restart()
 
