@@ -9,15 +9,7 @@ Public Class LogonTests
 
     <Fact>
     Sub RealLogonGivesConnectionStringAndIsRemembered()
-        Dim main = Start(
-            Sub(f)
-                Dim login = DirectCast(f, frmLogin)
-                login.chkDemo.Checked = False
-                login.DatabaseTextBox.Text = "orcl"
-                login.UsernameTextBox.Text = "scott"
-                login.PasswordTextBox.Text = "tiger"
-                login.OK.PerformClick()
-            End Sub)
+        Dim main = Start(LogOnReal("orcl", "scott", "tiger"))
         Assert.Equal("Data Source=orcl;User Id=scott;Password=tiger", main.strConnectionString)
         main.Close()
         Restart()
@@ -59,22 +51,12 @@ Public Class LogonTests
     Sub BlankUserNameShowsMessageAndKeepsLogonOpen()
         Dim message As String = Nothing
         Dim main = Start(
-            Sub(f)
-                Dim login = DirectCast(f, frmLogin)
-                login.chkDemo.Checked = False
-                login.DatabaseTextBox.Text = "orcl"
-                login.UsernameTextBox.Text = "  "
-                login.OK.PerformClick()
-            End Sub,
+            LogOnReal("orcl", "  "),
             Sub(f)
                 message = f.Text
                 DirectCast(f.AcceptButton, Button).PerformClick()
             End Sub,
-            Sub(f)
-                Dim login = DirectCast(f, frmLogin)
-                login.UsernameTextBox.Text = "scott"
-                login.OK.PerformClick()
-            End Sub)
+            LogOnReal("orcl", "scott"))
         Assert.Equal("Error", message)
         Assert.Equal("Data Source=orcl;User Id=scott;Password=", main.strConnectionString)
         main.Close()

@@ -17,19 +17,9 @@ Public Class RunTests
         IO.File.Delete(database)
     End Sub
 
-    Private Function LogOnReal() As frmMain
-        Return Start(Sub(f)
-                         Dim login = DirectCast(f, frmLogin)
-                         login.chkDemo.Checked = False
-                         login.DatabaseTextBox.Text = database
-                         login.UsernameTextBox.Text = "scott"
-                         login.OK.PerformClick()
-                     End Sub)
-    End Function
-
     <Fact>
     Sub SelectShowsTheRowsInTheGrid()
-        Dim main = LogOnReal()
+        Dim main = Start(LogOnReal(database, "scott"))
         main.txtSQL.Text = "select * from emp"
         main.btnRun.PerformClick()
         Assert.Equal("ename", main.grdResults.Columns(1).HeaderText)
@@ -39,7 +29,7 @@ Public Class RunTests
 
     <Fact>
     Sub ErrorShowsMessageAndWindowStaysUsable()
-        Dim main = LogOnReal()
+        Dim main = Start(LogOnReal(database, "scott"))
         main.txtSQL.Text = "select * from dept"
         Dim caption As String = Nothing
         Answer(Sub(f)

@@ -34,6 +34,17 @@ Module Ui
         Return main
     End Function
 
+    Function LogOnReal(ByVal database As String, ByVal userName As String, Optional ByVal password As String = "") As Action(Of Form)
+        Return Sub(f)
+                   Dim login = DirectCast(f, frmLogin)
+                   login.chkDemo.Checked = False
+                   login.DatabaseTextBox.Text = database
+                   login.UsernameTextBox.Text = userName
+                   login.PasswordTextBox.Text = password
+                   login.OK.PerformClick()
+               End Sub
+    End Function
+
     Sub LogOnDemo(ByVal f As Form)
         Dim login = DirectCast(f, frmLogin)
         login.chkDemo.Checked = True
