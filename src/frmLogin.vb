@@ -18,8 +18,8 @@ Public Class frmLogin
             My.Settings.LastRunningMode = "REAL"
             My.Settings.LastDatabase = DatabaseTextBox.Text
             My.Settings.LastUsername = UsernameTextBox.Text
-            ' The fields go in untrimmed, and the password is never kept in settings.
-            strConnectionString = "Data Source=" & DatabaseTextBox.Text & ";User Id=" & UsernameTextBox.Text & ";Password=" & PasswordTextBox.Text
+            ' The fields go in untrimmed, quoted where they hold connection-string syntax, and the password is never kept in settings.
+            strConnectionString = New Common.DbConnectionStringBuilder From {{"Data Source", DatabaseTextBox.Text}, {"User Id", UsernameTextBox.Text}, {"Password", PasswordTextBox.Text}}.ConnectionString
         End If
         Me.DialogResult = DialogResult.OK
     End Sub

@@ -9,8 +9,8 @@ Public Class LogonTests
 
     <Fact>
     Sub RealLogonGivesConnectionStringAndIsRemembered()
-        Dim main = Start(LogOnReal("orcl", "scott", "tiger"))
-        Assert.Equal("Data Source=orcl;User Id=scott;Password=tiger", main.strConnectionString)
+        Dim main = Start(LogOnReal("orcl", "scott", "ti;ger"))
+        Assert.Equal("Data Source=orcl;User Id=scott;Password=""ti;ger""", main.strConnectionString)
         main.Close()
         Restart()
 
